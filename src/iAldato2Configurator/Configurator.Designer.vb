@@ -1,0 +1,86 @@
+Namespace iAldato2Configurator
+Partial Class Configurator
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents tcConfig As System.Windows.Forms.TabControl
+    Friend WithEvents tpGeneral As System.Windows.Forms.TabPage
+    Friend WithEvents tpPrograms1 As System.Windows.Forms.TabPage
+    Friend WithEvents lblDirGfx As System.Windows.Forms.Label
+    Friend WithEvents DirGfx As System.Windows.Forms.ComboBox
+    Friend WithEvents lblFontName As System.Windows.Forms.Label
+    Friend WithEvents FontName As System.Windows.Forms.ComboBox
+    Friend WithEvents lblAnimationsSpeed As System.Windows.Forms.Label
+    Friend WithEvents AnimationsSpeed As System.Windows.Forms.TrackBar
+    Friend WithEvents lblStartWithIcons As System.Windows.Forms.Label
+    Friend WithEvents StartWithIcons As System.Windows.Forms.CheckBox
+    Friend WithEvents lblConfirmClose As System.Windows.Forms.Label
+    Friend WithEvents ConfirmClose As System.Windows.Forms.CheckBox
+    Friend WithEvents lblPushIcons As System.Windows.Forms.Label
+    Friend WithEvents PushIcons As System.Windows.Forms.CheckBox
+    Friend WithEvents mniSave As System.Windows.Forms.MenuItem
+    Friend WithEvents mniExit As System.Windows.Forms.MenuItem
+    Friend WithEvents tpHome1 As System.Windows.Forms.TabPage
+    Friend WithEvents tpScrollList As System.Windows.Forms.TabPage
+    Friend WithEvents tpPrograms2 As System.Windows.Forms.TabPage
+    Friend WithEvents lblShowNameIcons As System.Windows.Forms.Label
+    Friend WithEvents ShowNameIcons As System.Windows.Forms.CheckBox
+    Friend WithEvents IconWidth As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents lblIconsSize As System.Windows.Forms.Label
+    Friend WithEvents IconHeight As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents lblIconsSpace As System.Windows.Forms.Label
+    Friend WithEvents IconSpaceY As System.Windows.Forms.NumericUpDown
+    Friend WithEvents IconSpaceX As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lblIconTextSize As System.Windows.Forms.Label
+    Friend WithEvents IconTextSize As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lblBackColorIconsPage As System.Windows.Forms.Label
+    Friend WithEvents BackColorIconsPage As System.Windows.Forms.Button
+    Friend WithEvents pbTop As System.Windows.Forms.PictureBox
+    Friend WithEvents pctBackGeneral As System.Windows.Forms.PictureBox
+    Friend WithEvents pctBackPrograms1 As System.Windows.Forms.PictureBox
+    Friend WithEvents pctBackHome1 As System.Windows.Forms.PictureBox
+    Friend WithEvents pctBackPrograms2 As System.Windows.Forms.PictureBox
+    Friend WithEvents pctBackScrollList As System.Windows.Forms.PictureBox
+    Friend WithEvents lblStartWithWindows As System.Windows.Forms.Label
+    Friend WithEvents StartWithWindows As System.Windows.Forms.CheckBox
+    Friend WithEvents lblScrollListNumRows As System.Windows.Forms.Label
+    Friend WithEvents ScrollListNumRows As System.Windows.Forms.NumericUpDown
+    Friend WithEvents ScrollListLoadIcons As System.Windows.Forms.CheckBox
+    Friend WithEvents lblScrollListLoadIcons As System.Windows.Forms.Label
+    Friend WithEvents ScrollListWindows As System.Windows.Forms.CheckBox
+    Friend WithEvents lblScrollListWindows As System.Windows.Forms.Label
+    Friend WithEvents tpHome3 As System.Windows.Forms.TabPage
+    Friend WithEvents pctBackHome3 As System.Windows.Forms.PictureBox
+    Friend WithEvents lstHomeButtons As System.Windows.Forms.ListBox
+    Friend WithEvents pctHomeBtn As System.Windows.Forms.PictureBox
+    Friend WithEvents HomeBtnActive As System.Windows.Forms.CheckBox
+    Friend WithEvents lblHomeBtnActive As System.Windows.Forms.Label
+    Friend WithEvents HomeBtnOpenAnim As System.Windows.Forms.CheckBox
+    Friend WithEvents lblHomeBtnOpenAnim As System.Windows.Forms.Label
+    Friend WithEvents HomeBtnLinkArgs As System.Windows.Forms.TextBox
+    Friend WithEvents lblHomeBtnLinkArgs As System.Windows.Forms.Label
+    Friend WithEvents HomeBtnLink As System.Windows.Forms.TextBox
+    Friend WithEvents lblHomeBtnLink As System.Windows.Forms.Label
+    Friend WithEvents HomeBtnImm As System.Windows.Forms.TextBox
+    Friend WithEvents lblHomeBtnImm As System.Windows.Forms.Label
+    Friend WithEvents lblHomeBtnType As System.Windows.Forms.Label
+    Friend WithEvents HomeBtnType As System.Windows.Forms.ComboBox
+    Friend WithEvents HomeBtnLinkDel As System.Windows.Forms.Button
+    Friend WithEvents HomeBtnImmDel As System.Windows.Forms.Button
+    Friend WithEvents HomeBtnLinkArgsDel As System.Windows.Forms.Button
+    Friend WithEvents HomeBtnLinkBrowse As System.Windows.Forms.Button
+    Friend WithEvents HomeBtnImmBrowse As System.Windows.Forms.Button
+    Friend WithEvents BackHomeColor As System.Windows.Forms.Button
+    Friend WithEvents lblBackHomeColor As System.Windows.Forms.Label
+    Friend WithEvents BackHomeImageBrowse As System.Windows.Forms.Button
+    Friend WithEvents BackHomeImageDel As System.Windows.Forms.Button
+    Friend WithEvents BackHomeImage As System.Windows.Forms.TextBox
+    Friend WithEvents lblBackHomeImage As System.Windows.Forms.Label
+    Friend WithEvents tpHome2 As System.Windows.Forms.TabPage
+    Friend WithEvents pctBackHome2 As System.Windows.Forms.PictureBox
+    Friend WithEvents lblNPage As System.Windows.Forms.Label
+    Friend WithEvents txtPreview As System.Windows.Forms.TextBox
+
+End Class
+End Namespace
