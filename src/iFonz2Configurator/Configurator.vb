@@ -191,11 +191,11 @@ Partial Public Class Configurator
 
     Private SettingsOps As iFonz2Library.Settings
     ''' <summary>
-    ''' This is the folder of the running executable, taken from the assembly's CodeBase rather than
-    ''' the current directory. A launch from another working folder still resolves to the same
-    ''' place.
+    ''' This is the folder of the running executable, taken from the assembly's CodeBase (a file
+    ''' URI, hence LocalPath) rather than the current directory. A launch from another working
+    ''' folder still resolves to the same place.
     ''' </summary>
-    Private DirProgram As String = System.IO.Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly().GetName().CodeBase)
+    Private DirProgram As String = System.IO.Path.GetDirectoryName(New Uri(System.Reflection.Assembly.GetExecutingAssembly().GetName().CodeBase).LocalPath)
     ''' <summary>
     ''' Field initializers run before InitializeComponent, so Font.Name here is the form's inherited
     ''' default font. A font chosen in the designer does not affect it.
@@ -245,8 +245,8 @@ Partial Public Class Configurator
     ''' </summary>
     Public Shared Sub Main()
         ' This uses the My.Forms default instance, so anywhere else that reads
-        ' My.Forms.Configurator gets this same running form and not a new one.
-        System.Windows.Forms.Application.Run(My.Forms.Configurator)
+        ' My.Forms.iFonz2Configurator_Configurator gets this same running form and not a new one.
+        System.Windows.Forms.Application.Run(My.Forms.iFonz2Configurator_Configurator)
     End Sub
 
     ''' <summary>
