@@ -205,7 +205,7 @@ Partial Public Class Configurator
         ' Both the key and the id equal the current count, which is the new icon's position at the
         ' end. With four icons the new one gets 4.
         SettingsOps.Icons.Add(lstIcons.Items.Count, New iFonz2Library.MyIcon(lstIcons.Items.Count, "New Program", "", "", "", False, True))
-        lstIcons.Items.Add("New program")
+        lstIcons.Items.Add("New Program")
         ' Selecting the new row loads its fields through lstIcons_SelectedIndexChanged.
         lstIcons.SelectedIndex() = lstIcons.Items.Count - 1
     End Sub
