@@ -1,14 +1,7 @@
 Imports iFonz2Configurator
 
 Public Class ConfiguratorTests
-    Implements IDisposable
-
-    Private Form As Configurator
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        If Form IsNot Nothing Then Form.Close()
-        IO.File.Delete(SettingsFile)
-    End Sub
+    Inherits FormTest
 
     <Fact>
     Public Sub StartShowsTheSettingsFileThemesAndIcons()

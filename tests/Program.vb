@@ -43,3 +43,15 @@ Public Module Program
         End Using
     End Sub
 End Module
+
+''' <summary>A test of a started Configurator; it closes the window and removes Settings.xml.</summary>
+Public MustInherit Class FormTest
+    Implements IDisposable
+
+    Protected Form As Configurator
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        If Form IsNot Nothing Then Form.Close()
+        IO.File.Delete(SettingsFile)
+    End Sub
+End Class

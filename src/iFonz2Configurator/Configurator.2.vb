@@ -33,6 +33,8 @@ Partial Public Class Configurator
         HomeBtnsLink = SettingsOps.HomeBtnsLink
         HomeBtnsLinkArgs = SettingsOps.HomeBtnsLinkArgs
         HomeBtnsOpenAnim = SettingsOps.HomeBtnsOpenAnim
+        AnimationsSpeed_ValueChanged(AnimationsSpeed, EventArgs.Empty)
+        tcConfig_SelectedIndexChanged(tcConfig, EventArgs.Empty)
     End Sub
 
     ''' <summary>

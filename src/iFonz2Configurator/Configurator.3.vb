@@ -2,15 +2,16 @@ Namespace iFonz2Configurator
 Partial Public Class Configurator
     Inherits System.Windows.Forms.Form
 
-    Private Sub TextColorCalTop_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextColorCalTop.Click
+    Private Sub ColorButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextColorCalTop.Click, TextColorCalCenter.Click, BackHomeColor.Click, ClockColorHour.Click, ClockColorMin.Click, ClockColorSec.Click
+        Dim ColorButton As Button = sender
         ' One colour dialog is made on first use and shared by every colour button. It opens
         ' preset to the button's current colour.
         If ColorDialog Is Nothing Then ColorDialog = New ColorDialogEx()
-        ColorDialog.SelColor = TextColorCalTop.BackColor
+        ColorDialog.SelColor = ColorButton.BackColor
         ColorDialog.ShowDialog()
         ' An empty selection leaves the button colour unchanged. The button's BackColor is the
         ' stored value.
-        If Not ColorDialog.SelColor.IsEmpty Then TextColorCalTop.BackColor = ColorDialog.SelColor
+        If Not ColorDialog.SelColor.IsEmpty Then ColorButton.BackColor = ColorDialog.SelColor
     End Sub
 
     Private Sub BackColorIconsPage_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BackColorIconsPage.Click
@@ -23,12 +24,6 @@ Partial Public Class Configurator
     Private Sub lstIcons_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lstIcons.SelectedIndexChanged
         If lstIcons.SelectedIndex < 0 Then Exit Sub
         If lstIcons.SelectedIndex > (lstIcons.Items.Count - 1) Then lstIcons.SelectedIndex = lstIcons.Items.Count - 1
-        ' The old preview is disposed before a new one is made, so repeated selections do not pile
-        ' up undisposed bitmaps.
-        If Not pctIcon.Image Is Nothing Then
-            pctIcon.Image.Dispose()
-            pctIcon.Image = Nothing
-        End If
         Dim Sel As Integer = lstIcons.SelectedIndex
         ' Set while the fields are filled from the stored icon. Each assignment below fires
         ' Icon_ValueChanged, which writes all five fields back to the selected icon. Without the
@@ -40,12 +35,26 @@ Partial Public Class Configurator
         IconLink.Text = SettingsOps.Icons.Item(Sel).Link
         IconLinkArgs.Text = SettingsOps.Icons.Item(Sel).LinkArgs
         IconOpenAnimation.Checked = SettingsOps.Icons.Item(Sel).OpenAnimation
-        If IconImm.Text <> String.Empty Then
-            If IO.File.Exists(IconImm.Text) Then
+        ShowPreview(pctIcon, IconImm.Text)
+        IconLoad = False
+    End Sub
+
+    ''' <summary>
+    ''' Shows the image file in Box, or no image when the path is empty or the file is missing.
+    ''' </summary>
+    Private Sub ShowPreview(ByVal Box As PictureBox, ByVal File As String)
+        ' The old preview is disposed before a new one is made, so repeated selections do not pile
+        ' up undisposed bitmaps.
+        If Not Box.Image Is Nothing Then
+            Box.Image.Dispose()
+            Box.Image = Nothing
+        End If
+        If File <> String.Empty Then
+            If IO.File.Exists(File) Then
                 Dim Bmp As Bitmap
                 ' The file is copied into a new bitmap and released at once, so the preview does
                 ' not keep the image file open while it is shown.
-                Using OpnBmp As New Bitmap(IconImm.Text)
+                Using OpnBmp As New Bitmap(File)
                     Bmp = New Bitmap(OpnBmp.Width, OpnBmp.Height)
                     Using Graph As Graphics = Graphics.FromImage(Bmp)
                         Graph.Clear(Color.White)
@@ -56,10 +65,9 @@ Partial Public Class Configurator
                         Graph.DrawImage(OpnBmp, New Rectangle(0, 0, Bmp.Width, Bmp.Height), 0, 0, Bmp.Width, Bmp.Height, GraphicsUnit.Pixel, ImgAttr)
                     End Using
                 End Using
-                pctIcon.Image = Bmp
+                Box.Image = Bmp
             End If
         End If
-        IconLoad = False
     End Sub
 
     ''' <summary>
@@ -98,27 +106,7 @@ Partial Public Class Configurator
             SettingsOps.Icons.Item(Sel).LinkArgs = IconLinkArgs.Text
             SettingsOps.Icons.Item(Sel).OpenAnimation = IconOpenAnimation.Checked
             Try
-                If TryCast(sender, TextBox).Name = "IconImm" Then
-                    If Not pctIcon.Image Is Nothing Then
-                        pctIcon.Image.Dispose()
-                        pctIcon.Image = Nothing
-                    End If
-                    If IconImm.Text <> String.Empty Then
-                        If IO.File.Exists(IconImm.Text) Then
-                            Dim Bmp As Bitmap
-                            Using OpnBmp As New Bitmap(IconImm.Text)
-                                Bmp = New Bitmap(OpnBmp.Width, OpnBmp.Height)
-                                Using Graph As Graphics = Graphics.FromImage(Bmp)
-                                    Graph.Clear(Color.White)
-                                    Dim ImgAttr As New Drawing.Imaging.ImageAttributes()
-                                    ImgAttr.SetColorKey(OpnBmp.GetPixel(0, 0), OpnBmp.GetPixel(0, 0))
-                                    Graph.DrawImage(OpnBmp, New Rectangle(0, 0, Bmp.Width, Bmp.Height), 0, 0, Bmp.Width, Bmp.Height, GraphicsUnit.Pixel, ImgAttr)
-                                End Using
-                            End Using
-                            pctIcon.Image = Bmp
-                        End If
-                    End If
-                End If
+                If TryCast(sender, TextBox).Name = "IconImm" Then ShowPreview(pctIcon, IconImm.Text)
             Catch ex As Exception
             End Try
         End If
@@ -137,23 +125,11 @@ Partial Public Class Configurator
     End Sub
 
     Private Sub IconImmBrowse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles IconImmBrowse.Click
-        ' One file dialog is shared by both browse buttons. A start folder set earlier stays in
-        ' place unless it is replaced here.
-        If FileDialog Is Nothing Then FileDialog = New OpenFileDialogEx()
-        FileDialog.Filter = "*.*"
-        ' The dialog starts in the current file's folder only when that folder exists.
-        If IconImm.Text <> String.Empty AndAlso IO.Directory.Exists(IO.Path.GetDirectoryName(IconImm.Text)) Then FileDialog.currentPath = IO.Path.GetDirectoryName(IconImm.Text)
-        FileDialog.ShowDialog()
-        ' An empty file name leaves the field unchanged.
-        If FileDialog.FileName <> String.Empty Then IconImm.Text = FileDialog.FileName
+        BrowseInto(IconImm)
     End Sub
 
     Private Sub IconLinkBrowse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles IconLinkBrowse.Click
-        If FileDialog Is Nothing Then FileDialog = New OpenFileDialogEx()
-        FileDialog.Filter = "*.*"
-        If IconLink.Text <> String.Empty AndAlso IO.Directory.Exists(IO.Path.GetDirectoryName(IconLink.Text)) Then FileDialog.currentPath = IO.Path.GetDirectoryName(IconLink.Text)
-        FileDialog.ShowDialog()
-        If FileDialog.FileName <> String.Empty Then IconLink.Text = FileDialog.FileName
+        BrowseInto(IconLink)
     End Sub
 
     Private Sub btnUpIcon_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUpIcon.Click
@@ -324,6 +300,108 @@ Partial Public Class Configurator
         ColorDialog.SelColor = IconTextColor.BackColor
         ColorDialog.ShowDialog()
         If Not ColorDialog.SelColor.IsEmpty Then IconTextColor.BackColor = ColorDialog.SelColor
+    End Sub
+
+    Private Sub lstHomeButtons_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lstHomeButtons.SelectedIndexChanged
+        ' The list's last row is empty and is no button.
+        If lstHomeButtons.SelectedIndex < 0 OrElse lstHomeButtons.SelectedIndex > 11 Then Exit Sub
+        Dim Sel As Integer = lstHomeButtons.SelectedIndex
+        ' Set while the fields are filled from the button, as IconLoad is for an icon.
+        HomeBtnLoad = True
+        HomeBtnActive.Checked = HomeBtnsActive(Sel)
+        HomeBtnType.Text = HomeBtnsType(Sel)
+        HomeBtnImm.Text = HomeBtnsImm(Sel)
+        HomeBtnLink.Text = HomeBtnsLink(Sel)
+        HomeBtnLinkArgs.Text = HomeBtnsLinkArgs(Sel)
+        HomeBtnOpenAnim.Checked = HomeBtnsOpenAnim(Sel)
+        ShowPreview(pctHomeBtn, HomeBtnImm.Text)
+        HomeBtnLoad = False
+    End Sub
+
+    Private Sub HomeBtn_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles HomeBtnActive.CheckStateChanged, HomeBtnType.SelectedIndexChanged, HomeBtnImm.TextChanged, HomeBtnLink.TextChanged, HomeBtnLinkArgs.TextChanged, HomeBtnOpenAnim.CheckStateChanged
+        If HomeBtnLoad Then Exit Sub
+        Dim Sel As Integer = lstHomeButtons.SelectedIndex
+        If Sel < 0 OrElse Sel > 11 Then Exit Sub
+        HomeBtnsActive(Sel) = HomeBtnActive.Checked
+        HomeBtnsType(Sel) = HomeBtnType.Text
+        HomeBtnsImm(Sel) = HomeBtnImm.Text
+        HomeBtnsLink(Sel) = HomeBtnLink.Text
+        HomeBtnsLinkArgs(Sel) = HomeBtnLinkArgs.Text
+        HomeBtnsOpenAnim(Sel) = HomeBtnOpenAnim.Checked
+        If sender Is HomeBtnImm Then ShowPreview(pctHomeBtn, HomeBtnImm.Text)
+    End Sub
+
+    Private Sub HomeBtnImmDel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HomeBtnImmDel.Click
+        HomeBtnImm.Text = String.Empty
+    End Sub
+
+    Private Sub HomeBtnLinkDel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HomeBtnLinkDel.Click
+        HomeBtnLink.Text = String.Empty
+    End Sub
+
+    Private Sub HomeBtnLinkArgsDel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HomeBtnLinkArgsDel.Click
+        HomeBtnLinkArgs.Text = String.Empty
+    End Sub
+
+    Private Sub HomeBtnImmBrowse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HomeBtnImmBrowse.Click
+        BrowseInto(HomeBtnImm)
+    End Sub
+
+    Private Sub HomeBtnLinkBrowse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HomeBtnLinkBrowse.Click
+        BrowseInto(HomeBtnLink)
+    End Sub
+
+    ''' <summary>
+    ''' Picks a file into Field, for every browse button.
+    ''' </summary>
+    Private Sub BrowseInto(ByVal Field As TextBox)
+        ' One file dialog is shared by all the browse buttons. A start folder set earlier stays in
+        ' place unless it is replaced here.
+        If FileDialog Is Nothing Then FileDialog = New OpenFileDialogEx()
+        FileDialog.Filter = "*.*"
+        ' The dialog starts in the current file's folder only when that folder exists.
+        If Field.Text <> String.Empty AndAlso IO.Directory.Exists(IO.Path.GetDirectoryName(Field.Text)) Then FileDialog.currentPath = IO.Path.GetDirectoryName(Field.Text)
+        FileDialog.ShowDialog()
+        ' An empty file name leaves the field unchanged.
+        If FileDialog.FileName <> String.Empty Then Field.Text = FileDialog.FileName
+    End Sub
+
+    Private Sub BackHomeImageBrowse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BackHomeImageBrowse.Click
+        BrowseInto(BackHomeImage)
+    End Sub
+
+    Private Sub BackHomeImageDel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BackHomeImageDel.Click
+        BackHomeImage.Text = String.Empty
+    End Sub
+
+    Private Sub AnimationsSpeed_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles AnimationsSpeed.ValueChanged
+        lblAnimationsSpeed.Text = "Speed " & AnimationsSpeed.Value
+    End Sub
+
+    ''' <summary>
+    ''' Draws the page's title into pbTop between a previous and a next arrow, and numbers the
+    ''' page in lblNPage.
+    ''' </summary>
+    Private Sub tcConfig_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles tcConfig.SelectedIndexChanged
+        RectPrev = New Rectangle(0, 0, pbTop.Height, pbTop.Height)
+        RectNext = New Rectangle(pbTop.Width - pbTop.Height, 0, pbTop.Height, pbTop.Height)
+        Dim Bmp As New Bitmap(pbTop.Width, pbTop.Height)
+        Dim Graph As Graphics = Graphics.FromImage(Bmp)
+        Graph.Clear(tcConfig.SelectedTab.BackColor)
+        WriteShadowText(Graph, "<", fntArrow, Color.White, Color.Black, RectPrev.X, RectPrev.Y, 2, 2)
+        WriteShadowText(Graph, ">", fntArrow, Color.White, Color.Black, RectNext.X, RectNext.Y, 2, 2)
+        WriteShadowText(Graph, tcConfig.SelectedTab.Text, fntTab, Color.White, Color.Black, RectPrev.Right, (pbTop.Height - fntTab.Height) \ 2, 2, 2)
+        Graph.Dispose()
+        If Not pbTop.Image Is Nothing Then pbTop.Image.Dispose()
+        pbTop.Image = Bmp
+        lblNPage.Text = (tcConfig.SelectedIndex + 1) & "/" & tcConfig.TabCount
+    End Sub
+
+    Private Sub pbTop_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles pbTop.Click
+        Dim Pnt As Point = pbTop.PointToClient(Control.MousePosition)
+        ' There is no page before the first or after the last.
+        If RectPrev.Contains(Pnt) AndAlso tcConfig.SelectedIndex > 0 Then tcConfig.SelectedIndex -= 1
+        If RectNext.Contains(Pnt) AndAlso tcConfig.SelectedIndex < tcConfig.TabCount - 1 Then tcConfig.SelectedIndex += 1
     End Sub
 
     Private Sub AddThemes()
