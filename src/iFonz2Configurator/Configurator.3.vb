@@ -2,7 +2,7 @@ Namespace iFonz2Configurator
 Partial Public Class Configurator
     Inherits System.Windows.Forms.Form
 
-    Private Sub ColorButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextColorCalTop.Click, TextColorCalCenter.Click, BackColorIconsPage.Click, ClockDigitalDayColor.Click, ClockDigitalHourColor.Click, TextSignalColor.Click, TextBatteryColor.Click, IconTextColor.Click, BackHomeColor.Click, ClockColorHour.Click, ClockColorMin.Click, ClockColorSec.Click
+    Private Sub ColorButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextColorCalTop.Click, TextColorCalCenter.Click, BackHomeColor.Click, ClockColorHour.Click, ClockColorMin.Click, ClockColorSec.Click
         Dim ColorButton As Button = sender
         ' One colour dialog is made on first use and shared by every colour button. It opens
         ' preset to the button's current colour.
@@ -12,6 +12,13 @@ Partial Public Class Configurator
         ' An empty selection leaves the button colour unchanged. The button's BackColor is the
         ' stored value.
         If Not ColorDialog.SelColor.IsEmpty Then ColorButton.BackColor = ColorDialog.SelColor
+    End Sub
+
+    Private Sub BackColorIconsPage_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BackColorIconsPage.Click
+        If ColorDialog Is Nothing Then ColorDialog = New ColorDialogEx()
+        ColorDialog.SelColor = BackColorIconsPage.BackColor
+        ColorDialog.ShowDialog()
+        If Not ColorDialog.SelColor.IsEmpty Then BackColorIconsPage.BackColor = ColorDialog.SelColor
     End Sub
 
     Private Sub lstIcons_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lstIcons.SelectedIndexChanged
@@ -199,6 +206,34 @@ Partial Public Class Configurator
         End If
     End Sub
 
+    Private Sub ClockDigitalDayColor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClockDigitalDayColor.Click
+        If ColorDialog Is Nothing Then ColorDialog = New ColorDialogEx()
+        ColorDialog.SelColor = ClockDigitalDayColor.BackColor
+        ColorDialog.ShowDialog()
+        If Not ColorDialog.SelColor.IsEmpty Then ClockDigitalDayColor.BackColor = ColorDialog.SelColor
+    End Sub
+
+    Private Sub ClockDigitalHourColor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClockDigitalHourColor.Click
+        If ColorDialog Is Nothing Then ColorDialog = New ColorDialogEx()
+        ColorDialog.SelColor = ClockDigitalHourColor.BackColor
+        ColorDialog.ShowDialog()
+        If Not ColorDialog.SelColor.IsEmpty Then ClockDigitalHourColor.BackColor = ColorDialog.SelColor
+    End Sub
+
+    Private Sub TextSignalColor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextSignalColor.Click
+        If ColorDialog Is Nothing Then ColorDialog = New ColorDialogEx()
+        ColorDialog.SelColor = TextSignalColor.BackColor
+        ColorDialog.ShowDialog()
+        If Not ColorDialog.SelColor.IsEmpty Then TextSignalColor.BackColor = ColorDialog.SelColor
+    End Sub
+
+    Private Sub TextBatteryColor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBatteryColor.Click
+        If ColorDialog Is Nothing Then ColorDialog = New ColorDialogEx()
+        ColorDialog.SelColor = TextBatteryColor.BackColor
+        ColorDialog.ShowDialog()
+        If Not ColorDialog.SelColor.IsEmpty Then TextBatteryColor.BackColor = ColorDialog.SelColor
+    End Sub
+
     Private Sub ShowClocks_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ShowClocks.SelectedIndexChanged
         ' Every clock control is disabled first and then enabled for the chosen mode. Text
         ' matching no case leaves them all disabled.
@@ -258,6 +293,13 @@ Partial Public Class Configurator
                 ClockDigitalHour.Enabled = True
                 ClockDigitalHourColor.Enabled = True
         End Select
+    End Sub
+
+    Private Sub IconTextColor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles IconTextColor.Click
+        If ColorDialog Is Nothing Then ColorDialog = New ColorDialogEx()
+        ColorDialog.SelColor = IconTextColor.BackColor
+        ColorDialog.ShowDialog()
+        If Not ColorDialog.SelColor.IsEmpty Then IconTextColor.BackColor = ColorDialog.SelColor
     End Sub
 
     Private Sub lstHomeButtons_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lstHomeButtons.SelectedIndexChanged
