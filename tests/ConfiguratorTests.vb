@@ -46,7 +46,8 @@ Public Class ConfiguratorTests
         Form.IconName.Text = "Editor"
         Form.IconLinkArgs.Text = "-new"
         Form.mniSave.PerformClick()
-        Form.Close()
+        Form.mniExit.PerformClick()
+        Assert.True(Form.IsDisposed)
 
         Form = Restart()
         Assert.Equal("Power", Form.TextBattery.Text)
@@ -87,6 +88,17 @@ Public Class ConfiguratorTests
         ClickAndAnswer(Form, Form.btnDelIcon, DialogResult.Yes)
         AssertInStep(Form)
         Assert.Equal("", Form.IconName.Text)
+    End Sub
+
+    <Fact>
+    Public Sub SignalAndBatteryClearRestoreOnYesAndEmptyOnNo()
+        Form = Start(<Settings><TextSignal>Net</TextSignal><TextBattery>Power</TextBattery></Settings>)
+        ClickAndAnswer(Form, Form.TextSignalDel, DialogResult.Yes)
+        ClickAndAnswer(Form, Form.TextBatteryDel, DialogResult.No)
+        Assert.Equal({"Signal", ""}, {Form.TextSignal.Text, Form.TextBattery.Text})
+        ClickAndAnswer(Form, Form.TextSignalDel, DialogResult.No)
+        ClickAndAnswer(Form, Form.TextBatteryDel, DialogResult.Yes)
+        Assert.Equal({"", "Battery"}, {Form.TextSignal.Text, Form.TextBattery.Text})
     End Sub
 
     ''' <summary>Row i of the list is icon i, whose ID is i, and the names are these.</summary>
