@@ -15,7 +15,7 @@ Public Class ConfiguratorTests
                          <TextColorCalTop>#FF0000</TextColorCalTop>
                          <ShowClocks>Digital</ShowClocks>
                          <Icon ID="0" Name="Mail" Image="" Link="/bin/mail" LinkArgs="-n" OpenAnimation="true" Active="true"/>
-                         <Icon ID="1" Name="Web" Image="" Link="/bin/web" LinkArgs="" OpenAnimation="false" Active="true"/>
+                         <Icon ID="1" Name="Web" Image=<%= SettingsFile %> Link="/bin/web" LinkArgs="" OpenAnimation="false" Active="true"/>
                      </Settings>)
         Assert.Contains("Night", Form.DirGfx.Items.Cast(Of String)())
         Assert.Equal("Night", Form.DirGfx.Text)
@@ -31,6 +31,11 @@ Public Class ConfiguratorTests
         Assert.Equal(0, Form.lstIcons.SelectedIndex)
         Assert.Equal("/bin/mail", Form.IconLink.Text)
         Assert.True(Form.IconOpenAnimation.Checked)
+        ' An image file that is no image shows no preview, and the icon's fields stay editable.
+        Form.lstIcons.SelectedIndex = 1
+        Assert.Null(Form.pctIcon.Image)
+        Form.IconLink.Text = "/bin/www"
+        Assert.Equal("/bin/www", GetSettings(Form).Icons.Item(1).Link)
     End Sub
 
     <Fact>
@@ -62,6 +67,7 @@ Public Class ConfiguratorTests
     <Fact>
     Public Sub IconListRowsAndIconsMoveAndGoTogether()
         Form = Start(Nothing)
+        Click(Form, Form.btnUpIcon)
         For Each Name As String In {"A", "B", "C"}
             Click(Form, Form.btnAddIcon)
             Assert.Equal("New Program", Form.lstIcons.SelectedItem)
@@ -77,6 +83,14 @@ Public Class ConfiguratorTests
         Form.lstIcons.SelectedIndex = 2
         Click(Form, Form.btnDownIcon)
         AssertInStep(Form, "C", "A", "B")
+        ' With no row selected the buttons and the fields touch no icon.
+        Form.lstIcons.SelectedIndex = -1
+        Click(Form, Form.btnUpIcon)
+        Click(Form, Form.btnDownIcon)
+        ClickAndAnswer(Form, Form.btnDelIcon, DialogResult.Yes)
+        Form.IconName.Text = "D"
+        AssertInStep(Form, "C", "A", "B")
+        Form.lstIcons.SelectedIndex = 0
 
         ClickAndAnswer(Form, Form.btnDelIcon, DialogResult.No)
         AssertInStep(Form, "C", "A", "B")

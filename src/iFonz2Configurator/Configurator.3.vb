@@ -40,7 +40,8 @@ Partial Public Class Configurator
     End Sub
 
     ''' <summary>
-    ''' Shows the image file in Box, or no image when the path is empty or the file is missing.
+    ''' Shows the image file in Box, or no image when the path is empty, the file is missing or it
+    ''' is no image.
     ''' </summary>
     Private Sub ShowPreview(ByVal Box As PictureBox, ByVal File As String)
         ' The old preview is disposed before a new one is made, so repeated selections do not pile
@@ -54,18 +55,23 @@ Partial Public Class Configurator
                 Dim Bmp As Bitmap
                 ' The file is copied into a new bitmap and released at once, so the preview does
                 ' not keep the image file open while it is shown.
-                Using OpnBmp As New Bitmap(File)
-                    Bmp = New Bitmap(OpnBmp.Width, OpnBmp.Height)
-                    Using Graph As Graphics = Graphics.FromImage(Bmp)
-                        Graph.Clear(Color.White)
-                        Dim ImgAttr As New Drawing.Imaging.ImageAttributes()
-                        ' The top-left pixel's colour is keyed out as transparent, so those areas
-                        ' show the white background cleared above.
-                        ImgAttr.SetColorKey(OpnBmp.GetPixel(0, 0), OpnBmp.GetPixel(0, 0))
-                        Graph.DrawImage(OpnBmp, New Rectangle(0, 0, Bmp.Width, Bmp.Height), 0, 0, Bmp.Width, Bmp.Height, GraphicsUnit.Pixel, ImgAttr)
+                Try
+                    Using OpnBmp As New Bitmap(File)
+                        Bmp = New Bitmap(OpnBmp.Width, OpnBmp.Height)
+                        Using Graph As Graphics = Graphics.FromImage(Bmp)
+                            Graph.Clear(Color.White)
+                            Using ImgAttr As New Drawing.Imaging.ImageAttributes()
+                                ' The top-left pixel's colour is keyed out as transparent, so those
+                                ' areas show the white background cleared above.
+                                ImgAttr.SetColorKey(OpnBmp.GetPixel(0, 0), OpnBmp.GetPixel(0, 0))
+                                Graph.DrawImage(OpnBmp, New Rectangle(0, 0, Bmp.Width, Bmp.Height), 0, 0, Bmp.Width, Bmp.Height, GraphicsUnit.Pixel, ImgAttr)
+                            End Using
+                        End Using
                     End Using
-                End Using
-                Box.Image = Bmp
+                    Box.Image = Bmp
+                Catch ex As ArgumentException
+                    ' A file that is no image cannot be opened as a bitmap and shows no preview.
+                End Try
             End If
         End If
     End Sub
@@ -88,7 +94,8 @@ Partial Public Class Configurator
                 pctIcon.Image.Dispose()
                 pctIcon.Image = Nothing
             End If
-        Else
+        ElseIf lstIcons.SelectedIndex >= 0 Then
+            ' Edits go to the selected icon; with no row selected they are not stored.
             Dim Sel As Integer = lstIcons.SelectedIndex
             Try
                 If TryCast(sender, TextBox).Name = "IconName" Then
@@ -133,8 +140,8 @@ Partial Public Class Configurator
     End Sub
 
     Private Sub btnUpIcon_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUpIcon.Click
-        ' The top row cannot move up.
-        If lstIcons.SelectedIndex = 0 Then Exit Sub
+        ' The top row cannot move up, and with no row selected nothing moves.
+        If lstIcons.SelectedIndex <= 0 Then Exit Sub
         Dim Sel As Integer = lstIcons.SelectedIndex
         ' After the swap, both list rows are reloaded from the settings so the names follow the
         ' new order. Selecting the moved row then reloads the fields.
@@ -145,8 +152,8 @@ Partial Public Class Configurator
     End Sub
 
     Private Sub btnDownIcon_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDownIcon.Click
-        ' The last row cannot move down.
-        If lstIcons.SelectedIndex = lstIcons.Items.Count - 1 Then Exit Sub
+        ' The last row cannot move down, and with no row selected nothing moves.
+        If lstIcons.SelectedIndex < 0 OrElse lstIcons.SelectedIndex = lstIcons.Items.Count - 1 Then Exit Sub
         Dim Sel As Integer = lstIcons.SelectedIndex
         SettingsOps.MoveIcon(Sel, Sel + 1)
         lstIcons.Items(Sel) = SettingsOps.Icons.Item(Sel).Name
@@ -155,7 +162,7 @@ Partial Public Class Configurator
     End Sub
 
     Private Sub btnDelIcon_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelIcon.Click
-        If lstIcons.Items.Count = 0 Then Exit Sub
+        If lstIcons.SelectedIndex < 0 Then Exit Sub
         Dim Sel As Integer = lstIcons.SelectedIndex
         If MessageBox.Show("Are you sure to remove " & lstIcons.Items.Item(Sel) & "?", "Request confirm", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1) = Windows.Forms.DialogResult.Yes Then
             SettingsOps.RemoveIcon(Sel)
@@ -426,8 +433,10 @@ Partial Public Class Configurator
     Public Sub WriteShadowText(ByRef g As System.Drawing.Graphics, ByVal Txt As String, ByVal Fnt As Font, ByVal Col As Color, ByVal Shadow As Color, ByVal X As Integer, ByVal Y As Integer, ByVal OffsetX As Integer, ByVal OffsetY As Integer)
         ' The shadow is drawn first so the text lands over it. With X = 10 and OffsetX = 2, the
         ' shadow starts at 12. Zero offsets skip the shadow.
-        If OffsetX <> 0 Or OffsetY <> 0 Then g.DrawString(Txt, Fnt, New SolidBrush(Shadow), X + OffsetX, Y + OffsetY)
-        g.DrawString(Txt, Fnt, New SolidBrush(Col), X, Y)
+        Using ShadowBrush As New SolidBrush(Shadow), TextBrush As New SolidBrush(Col)
+            If OffsetX <> 0 Or OffsetY <> 0 Then g.DrawString(Txt, Fnt, ShadowBrush, X + OffsetX, Y + OffsetY)
+            g.DrawString(Txt, Fnt, TextBrush, X, Y)
+        End Using
     End Sub
 End Class
 End Namespace
