@@ -245,8 +245,8 @@ Partial Public Class Configurator
     ''' </summary>
     Public Shared Sub Main()
         ' This uses the My.Forms default instance, so anywhere else that reads
-        ' My.Forms.iFonz2Configurator_Configurator gets this same running form and not a new one.
-        System.Windows.Forms.Application.Run(My.Forms.iFonz2Configurator_Configurator)
+        ' My.Forms.Configurator gets this same running form and not a new one.
+        System.Windows.Forms.Application.Run(My.Forms.Configurator)
     End Sub
 
     ''' <summary>
