@@ -1,11 +1,3 @@
-Imports System.ComponentModel
-Imports System.IO
-Imports System.Reflection
-Imports System.Runtime
-Imports System.Resources
-Imports System.Drawing.Imaging
-Imports iFonz2Library
-
 Namespace iFonz2Configurator
 <Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class Configurator
@@ -205,7 +197,6 @@ Partial Public Class Configurator
     ''' This is the same typeface as fntTab, drawn larger and bold.
     ''' </summary>
     Private fntArrow As Font = New Font(Font.Name, 26, FontStyle.Bold)
-    Private ia As ImageAttributes = New ImageAttributes()
 
     Private RectNext As Rectangle
     Private RectPrev As Rectangle
