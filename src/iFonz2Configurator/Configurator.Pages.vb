@@ -190,7 +190,7 @@ Partial Public Class Configurator
         SettingsOps.Icons.Add(lstIcons.Items.Count, New iFonz2Library.MyIcon(lstIcons.Items.Count, "New Program", "", "", "", False, True))
         lstIcons.Items.Add("New Program")
         ' Selecting the new row loads its fields through lstIcons_SelectedIndexChanged.
-        lstIcons.SelectedIndex() = lstIcons.Items.Count - 1
+        lstIcons.SelectedIndex = lstIcons.Items.Count - 1
     End Sub
 
     Private Sub TextSignalDel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextSignalDel.Click
